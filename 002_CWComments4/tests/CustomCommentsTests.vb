@@ -1,5 +1,3 @@
-Imports System.Windows.Forms
-
 Public Class CustomCommentsTests
 
     Private Shared Sub SaveUserFile(ParamArray items As CommentItem())

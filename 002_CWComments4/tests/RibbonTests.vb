@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 Public Class RibbonTests
 
     Private Shared Function Handlers() As List(Of String)
