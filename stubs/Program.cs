@@ -89,6 +89,7 @@ namespace WordStandIn
             public XElement Element;
             public int Depth;
             public bool Hidden, Disabled, InsideBlocked;
+            public string Id { get { return (string)Element.Attribute("id"); } }
         }
 
         public Ribbon(object addIn, string customUI)
@@ -142,7 +143,7 @@ namespace WordStandIn
                 var getContent = (string)element.Attribute("getContent");
                 if (getContent != null)
                 {
-                    var content = current.Hidden || current.Disabled ? "" : (string)Call(getContent, new Control((string)element.Attribute("id")));
+                    var content = current.Hidden || current.Disabled ? "" : (string)Call(getContent, new Control(current.Id));
                     children = String.IsNullOrEmpty(content) ? new XElement("none") : XElement.Parse(content);
                 }
                 foreach (var entry in Walk(children, depth + 1, blocked || current.Hidden || current.Disabled)) yield return entry;
@@ -157,12 +158,12 @@ namespace WordStandIn
             {
                 if (only != null && (shownDepth < 0 || entry.Depth <= shownDepth))
                 {
-                    shownDepth = only.Contains((string)entry.Element.Attribute("id")) && !entry.Hidden ? entry.Depth : -1;
+                    shownDepth = only.Contains(entry.Id) && !entry.Hidden ? entry.Depth : -1;
                     if (shownDepth < 0) continue;
                 }
-                var line = new string(' ', 2 * entry.Depth) + entry.Element.Name.LocalName + " " + entry.Element.Attribute("id").Value;
+                var line = new string(' ', 2 * entry.Depth) + entry.Element.Name.LocalName + " " + entry.Id;
                 var getLabel = (string)entry.Element.Attribute("getLabel");
-                var label = getLabel != null ? (string)Call(getLabel, new Control(entry.Element.Attribute("id").Value))
+                var label = getLabel != null ? (string)Call(getLabel, new Control(entry.Id))
                                              : (string)entry.Element.Attribute("label");
                 if (label != null) line += " \"" + label + "\"";
                 if (entry.Hidden) line += " hidden";
@@ -181,7 +182,7 @@ namespace WordStandIn
 
         public void Press(string id)
         {
-            var entry = Walk(_customUI, 0, false).FirstOrDefault(e => (string)e.Element.Attribute("id") == id);
+            var entry = Walk(_customUI, 0, false).FirstOrDefault(e => e.Id == id);
             var onAction = entry == null ? null : (string)entry.Element.Attribute("onAction");
             if (entry == null)
                 Console.WriteLine("{0}: no such control on the ribbon", id);
