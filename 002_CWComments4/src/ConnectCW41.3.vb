@@ -152,7 +152,7 @@ Partial Public Class ConnectCW41
         applicationobject.selection.comments.add(applicationobject.selection.range, "Add an -ing to the base form of the word to form the present participle.")
     End Sub
     Sub endine(ByVal control As Office.IRibbonControl)
-        applicationobject.selection.comments.add(applicationobject.selection.range, "If the regular verb ends in -e remove the -e and add -ing to from the present participle (e.g., fry-frying).")
+        applicationobject.selection.comments.add(applicationobject.selection.range, "If the regular verb ends in -e remove the -e and add -ing to from the present participle (e.g., ride-riding).")
     End Sub
     Sub vowelconsvowel(ByVal control As Office.IRibbonControl)
         applicationobject.selection.comments.add(applicationobject.selection.range, "If the regular verb ends in consonant-vowel-consonant combination double the last consonant and add -ing to form the present participle (e.g., run-running).")
@@ -164,7 +164,7 @@ Partial Public Class ConnectCW41
         applicationobject.selection.comments.add(applicationobject.selection.range, "If the regular verb of two or more syllables ends in a stressed consonant-vowel-consonant combination double the last consonant and add -ing to form the present participle (e.g., refer-referring).")
     End Sub
     Sub vowelconsvowelunstressed(ByVal control As Office.IRibbonControl)
-        applicationobject.selection.comments.add(applicationobject.selection.range, "If the regular verb of two or more syllables ends in an unstressed consonant-vowel-consonant combination add -ing to form the present participle (e.g., refer-referring). ")
+        applicationobject.selection.comments.add(applicationobject.selection.range, "If the regular verb of two or more syllables ends in an unstressed consonant-vowel-consonant combination add -ing to form the present participle (e.g., visit-visiting). ")
     End Sub
     Sub PresentPerfectProgressive(ByVal control As Office.IRibbonControl)
         applicationobject.selection.comments.add(applicationobject.selection.range, "Use present perfect progressive tense to indicate that an action has been in progress and continues to continue at present (e.g., has been riding).")

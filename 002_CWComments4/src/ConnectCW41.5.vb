@@ -287,7 +287,7 @@ Partial Public Class ConnectCW41
     Public Sub ReflexiveFirstPersonplural(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use reflexive pronouns when you want to emphasize that the subject of the sentence does an action to him- or herself. For third person singular use we-ourselves. The noun and pronoun should be in agreement."
+        Dim initials As Object = "Use reflexive pronouns when you want to emphasize that the subject of the sentence does an action to him- or herself. For first person plural use we-ourselves. The noun and pronoun should be in agreement."
         comment.Add(range, initials)
     End Sub
     ''' <summary>

@@ -238,7 +238,7 @@ Partial Public Class ConnectCW41
         applicationObject.Selection.Comments.Add(applicationObject.Selection.Range, "Highlight more points of contrast.")
     End Sub
     Public Sub ParagraphTypeCompareContrastTransitionSimilarities(ByVal control As IRibbonControl)
-        applicationObject.Selection.Comments.Add(applicationObject.Selection.Range, "Transitional phrases or words that emphasize similarities (e.g., at the same time, in the same way, and similarly) are effective in classification paragraphs.")
+        applicationObject.Selection.Comments.Add(applicationObject.Selection.Range, "Transitional phrases or words that emphasize similarities (e.g., at the same time, in the same way, and similarly) are effective in compare-contrast paragraphs.")
     End Sub
     Public Sub ParagraphTypeCompareContrastTransitionDifferences(ByVal control As IRibbonControl)
         applicationObject.Selection.Comments.Add(applicationObject.Selection.Range, "Transitional phrases that emphasize differences (e.g., conversely, on the contrary, and however) are effective for use in compare-contrast paragraphs.")

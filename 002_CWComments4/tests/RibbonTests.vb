@@ -58,6 +58,10 @@ Public Class RibbonTests
     <InlineData("ParagraphTypeNarrativeWhy", "Why did this happen?")>
     <InlineData("Decimals", "Decimals should have a zero before the decimal point if the number is less than one.")>
     <InlineData("OverUnderUse", "Avoid overuse or underuse of abbreviations.")>
+    <InlineData("endine", "If the regular verb ends in -e remove the -e and add -ing to from the present participle (e.g., ride-riding).")>
+    <InlineData("vowelconsvowelunstressed", "If the regular verb of two or more syllables ends in an unstressed consonant-vowel-consonant combination add -ing to form the present participle (e.g., visit-visiting). ")>
+    <InlineData("ReflexiveFirstPersonplural", "Use reflexive pronouns when you want to emphasize that the subject of the sentence does an action to him- or herself. For first person plural use we-ourselves. The noun and pronoun should be in agreement.")>
+    <InlineData("ParagraphTypeCompareContrastTransitionSimilarities", "Transitional phrases or words that emphasize similarities (e.g., at the same time, in the same way, and similarly) are effective in compare-contrast paragraphs.")>
     Public Sub PressingAButtonCommentsOnTheSelection(id As String, text As String)
         Dim host As New AddInHost("Their going to the store.")
         host.Word.Selection.SetRange(0, 11)
