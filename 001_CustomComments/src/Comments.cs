@@ -130,6 +130,7 @@ namespace CustomComments
         {
             var editorForm = new EditorForm(_root, CommentsConfigPath);
             editorForm.ShowDialog();
+            editorForm.Dispose();
             // Reloads from the file, so every id is renumbered; ids handed out earlier no longer
             // point to the same items.
             Init();
