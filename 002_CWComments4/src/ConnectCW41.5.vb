@@ -26,13 +26,12 @@ Partial Public Class ConnectCW41
         ' The selection alone decides which text the feedback points at, and no handler checks its
         ' length or content.
         Dim range As Word.Range = applicationObject.Selection.Range
-        ' Despite its name, this variable holds the full comment body, not the reviewer's
-        ' initials. Comments.Add receives it as its Text argument, which is why it is declared as
-        ' Object rather than String.
-        Dim initials As Object = "The pronoun is masculine and refers to a indefinite noun. The noun and pronoun should be in agreement."
+        ' Comments.Add receives the comment body as its Text argument, which is why it is
+        ' declared as Object rather than String.
+        Dim commentText As Object = "The pronoun is masculine and refers to a indefinite noun. The noun and pronoun should be in agreement."
         ' Each click adds a new comment. Nothing looks for an existing one, so pressing the same
         ' button twice on the same text leaves two identical comments.
-        comment.Add(range, initials)
+        comment.Add(range, commentText)
     End Sub
     ''' <summary>
     ''' The ribbon calls its callbacks by method name. Renaming any of these public Subs, odd
@@ -42,8 +41,8 @@ Partial Public Class ConnectCW41
     Public Sub PronounAgrrementCompundPlural(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "This pronoun is singular and it refers to two (i.e., compound antecedent) plural nouns joined by an or an and. Use a plural pronoun when referring to a compound antecedent that contains two plural nouns joined by an or."
-        comment.Add(range, initials)
+        Dim commentText As Object = "This pronoun is singular and it refers to two (i.e., compound antecedent) plural nouns joined by an or an and. Use a plural pronoun when referring to a compound antecedent that contains two plural nouns joined by an or."
+        comment.Add(range, commentText)
     End Sub
     ''' <summary>
     ''' This handler and the next differ only in the conjunction joining the two singular nouns. The
@@ -52,14 +51,14 @@ Partial Public Class ConnectCW41
     Public Sub PronounAGreementCompundSingularor(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "This pronoun is plural and it refers to two (i.e., compound antecedent) singular nouns joined by an or. Use a singular pronoun when referring to a compound antecedent that contains two singular nouns joined by an or."
-        comment.Add(range, initials)
+        Dim commentText As Object = "This pronoun is plural and it refers to two (i.e., compound antecedent) singular nouns joined by an or. Use a singular pronoun when referring to a compound antecedent that contains two singular nouns joined by an or."
+        comment.Add(range, commentText)
     End Sub
     Public Sub PronounAGreementCompundSingularand(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "This pronoun is singular and it refers to two (i.e., compound antecedent) singular nouns joined by an and. Use a plural pronoun when referring to a compound antecedent that contains two singular nouns joined by an and."
-        comment.Add(range, initials)
+        Dim commentText As Object = "This pronoun is singular and it refers to two (i.e., compound antecedent) singular nouns joined by an and. Use a plural pronoun when referring to a compound antecedent that contains two singular nouns joined by an and."
+        comment.Add(range, commentText)
     End Sub
 
     '********************Subjective Pronouns****
@@ -68,8 +67,8 @@ Partial Public Class ConnectCW41
         ' expected form in parentheses.
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use first person subjective (pronoun is the subject of the sentence) here (i.e., I)."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use first person subjective (pronoun is the subject of the sentence) here (i.e., I)."
+        comment.Add(range, commentText)
     End Sub
     ''' <summary>
     ''' This text is identical to the second person plural handler, since "you" serves both numbers.
@@ -78,20 +77,20 @@ Partial Public Class ConnectCW41
     Public Sub SubjectivePronounSecondPersonsingular(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use second person subjective (pronoun is the subject of the sentence) here (i.e., you)."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use second person subjective (pronoun is the subject of the sentence) here (i.e., you)."
+        comment.Add(range, commentText)
     End Sub
     Public Sub SubjectivePronounThirdPersonsingular(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use third person subjective (pronoun is the subject of the sentence) here (i.e., he, she, it, who, or whoever)."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use third person subjective (pronoun is the subject of the sentence) here (i.e., he, she, it, who, or whoever)."
+        comment.Add(range, commentText)
     End Sub
     Public Sub SubjectivePronounFirstPersonplural(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use first person subjective (pronoun is the subject of the sentence) here (i.e., we)."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use first person subjective (pronoun is the subject of the sentence) here (i.e., we)."
+        comment.Add(range, commentText)
     End Sub
     ''' <summary>
     ''' This matches the second person singular text word for word. Both buttons produce the same
@@ -100,14 +99,14 @@ Partial Public Class ConnectCW41
     Public Sub SubjectivePronounSecondPersonplural(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use second person subjective (pronoun is the subject of the sentence) here (i.e., you)."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use second person subjective (pronoun is the subject of the sentence) here (i.e., you)."
+        comment.Add(range, commentText)
     End Sub
     Public Sub SubjectivePronounThirdPersonplural(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use third person subjective (pronoun is the subject of the sentence) here (i.e., they)."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use third person subjective (pronoun is the subject of the sentence) here (i.e., they)."
+        comment.Add(range, commentText)
     End Sub
 
     '**********************************Objective Pronouns*****************
@@ -116,8 +115,8 @@ Partial Public Class ConnectCW41
         ' object forms in place of the subject forms.
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use first person objective (pronoun is the object of the sentence) here (i.e., me)."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use first person objective (pronoun is the object of the sentence) here (i.e., me)."
+        comment.Add(range, commentText)
     End Sub
     ''' <summary>
     ''' This text is identical to the second person plural objective handler, because "you" is also
@@ -126,32 +125,32 @@ Partial Public Class ConnectCW41
     Public Sub ObjectivePronounSecondPersonsingular(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use second person objective (pronoun is the object of the sentence) here (i.e., you)."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use second person objective (pronoun is the object of the sentence) here (i.e., you)."
+        comment.Add(range, commentText)
     End Sub
     Public Sub ObjectivePronounThirdPersonsingular(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use third person objective (pronoun is the object of the sentence) here (i.e., him, her, it, whom, or whomever)."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use third person objective (pronoun is the object of the sentence) here (i.e., him, her, it, whom, or whomever)."
+        comment.Add(range, commentText)
     End Sub
     Public Sub ObjectivePronounFirstPersonplural(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use first person objective (pronoun is the object of the sentence) here (i.e., us)."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use first person objective (pronoun is the object of the sentence) here (i.e., us)."
+        comment.Add(range, commentText)
     End Sub
     Public Sub ObjectivePronounSecondPersonplural(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use second person objective (pronoun is the object of the sentence) here (i.e., you)."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use second person objective (pronoun is the object of the sentence) here (i.e., you)."
+        comment.Add(range, commentText)
     End Sub
     Public Sub ObjectivePronounThirdPersonplural(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use third person objective (pronoun is the object of the sentence) here (i.e., them)."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use third person objective (pronoun is the object of the sentence) here (i.e., them)."
+        comment.Add(range, commentText)
     End Sub
 
     '**************************Adjective Pronoun*************************
@@ -160,8 +159,8 @@ Partial Public Class ConnectCW41
         ' their). The possessive pronoun set further down covers the forms that replace the noun.
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use a first person possessive pronoun as an adjective (describes the ownership of the object of the sentence) here (i.e., my)."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use a first person possessive pronoun as an adjective (describes the ownership of the object of the sentence) here (i.e., my)."
+        comment.Add(range, commentText)
     End Sub
     ''' <summary>
     ''' This matches the second person plural possessive adjective text, since "your" serves both
@@ -170,32 +169,32 @@ Partial Public Class ConnectCW41
     Public Sub PossessiveAdjectivSecondPersonsingular(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use a second person possessive pronoun as an adjective (describes the ownership of the object of the sentence) here (i.e., your)."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use a second person possessive pronoun as an adjective (describes the ownership of the object of the sentence) here (i.e., your)."
+        comment.Add(range, commentText)
     End Sub
     Public Sub PossessiveAdjectivThirdPersonsingular(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use a third person possessive pronoun as an adjective (describes the ownership of the object of the sentence) here (i.e., his, her, its, or whose)."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use a third person possessive pronoun as an adjective (describes the ownership of the object of the sentence) here (i.e., his, her, its, or whose)."
+        comment.Add(range, commentText)
     End Sub
     Public Sub PossessiveAdjectivFirstPersonplural(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use a first person possessive pronoun as an adjective (describes the ownership of the object of the sentence) here (i.e., our)."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use a first person possessive pronoun as an adjective (describes the ownership of the object of the sentence) here (i.e., our)."
+        comment.Add(range, commentText)
     End Sub
     Public Sub PossessiveAdjectivSecondPersonplural(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use a second person possessive pronoun as an adjective (describes the ownership of the object of the sentence) here (i.e., your)."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use a second person possessive pronoun as an adjective (describes the ownership of the object of the sentence) here (i.e., your)."
+        comment.Add(range, commentText)
     End Sub
     Public Sub PossessiveAdjectivThirdPersonplural(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use a third person possessive pronoun as an adjective (describes the ownership of the object of the sentence) here (i.e., their)."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use a third person possessive pronoun as an adjective (describes the ownership of the object of the sentence) here (i.e., their)."
+        comment.Add(range, commentText)
     End Sub
 
 
@@ -205,8 +204,8 @@ Partial Public Class ConnectCW41
         ' calls it must use this exact name, not one built from the sibling pattern.
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use a first person possessive pronoun (takes the place of the possessive adjective and noun) here (i.e., mine)."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use a first person possessive pronoun (takes the place of the possessive adjective and noun) here (i.e., mine)."
+        comment.Add(range, commentText)
     End Sub
     ''' <summary>
     ''' This matches the second person plural possessive pronoun text, since "yours" serves both
@@ -215,32 +214,32 @@ Partial Public Class ConnectCW41
     Public Sub PossessivePronounSecondPersonsingular(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use a second person possessive pronoun (takes the place of the possessive adjective and noun) here (i.e., yours)."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use a second person possessive pronoun (takes the place of the possessive adjective and noun) here (i.e., yours)."
+        comment.Add(range, commentText)
     End Sub
     Public Sub PossessivePronounThirdPersonsingular(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use a third person possessive pronoun (takes the place of the possessive adjective and noun) here (i.e., his, or hers)."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use a third person possessive pronoun (takes the place of the possessive adjective and noun) here (i.e., his, or hers)."
+        comment.Add(range, commentText)
     End Sub
     Public Sub PossessivePronounFirstPersonplural(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use a first person possessive pronoun (describes the ownership of the object of the sentence or prepositional phrase) here (i.e., ours)."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use a first person possessive pronoun (describes the ownership of the object of the sentence or prepositional phrase) here (i.e., ours)."
+        comment.Add(range, commentText)
     End Sub
     Public Sub PossessivePronounSecondPersonplural(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use a second person possessive pronoun (takes the place of the possessive adjective and noun) here (i.e., yours)."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use a second person possessive pronoun (takes the place of the possessive adjective and noun) here (i.e., yours)."
+        comment.Add(range, commentText)
     End Sub
     Public Sub PossessivePronounThirdPersonplural(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use a third person possessive pronoun (takes the place of the possessive adjective and noun) here (i.e., theirs)."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use a third person possessive pronoun (takes the place of the possessive adjective and noun) here (i.e., theirs)."
+        comment.Add(range, commentText)
     End Sub
 
 
@@ -253,14 +252,14 @@ Partial Public Class ConnectCW41
         Dim range As Word.Range = applicationObject.Selection.Range
         ' The hyphenated pair (I-myself) shows the subject and its matching reflexive together.
         ' Each handler gives exactly one such pair.
-        Dim initials As Object = "Use reflexive pronouns when you want to emphasize that the subject of the sentence does an action to him- or herself. For first person singular use I-myself. The noun and pronoun should be in agreement."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use reflexive pronouns when you want to emphasize that the subject of the sentence does an action to him- or herself. For first person singular use I-myself. The noun and pronoun should be in agreement."
+        comment.Add(range, commentText)
     End Sub
     Public Sub ReflexiveSecondPersonsingular(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use reflexive pronouns when you want to emphasize that the subject of the sentence does an action to him- or herself. For second person singular use you-yourself. The noun and pronoun should be in agreement."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use reflexive pronouns when you want to emphasize that the subject of the sentence does an action to him- or herself. For second person singular use you-yourself. The noun and pronoun should be in agreement."
+        comment.Add(range, commentText)
     End Sub
     ''' <summary>
     ''' Third person singular is split into three buttons, masculine, feminine and the "it" form.
@@ -269,26 +268,26 @@ Partial Public Class ConnectCW41
     Public Sub ReflexiveThirdPersonMasculinesingular(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use reflexive pronouns when you want to emphasize that the subject of the sentence does an action to him- or herself. For third person singular use he-himself. The noun and pronoun should be in agreement."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use reflexive pronouns when you want to emphasize that the subject of the sentence does an action to him- or herself. For third person singular use he-himself. The noun and pronoun should be in agreement."
+        comment.Add(range, commentText)
     End Sub
     Public Sub ReflexiveThirdPersonFemininesingular(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use reflexive pronouns when you want to emphasize that the subject of the sentence does an action to him- or herself. For third person singular use she-herself. The noun and pronoun should be in agreement."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use reflexive pronouns when you want to emphasize that the subject of the sentence does an action to him- or herself. For third person singular use she-herself. The noun and pronoun should be in agreement."
+        comment.Add(range, commentText)
     End Sub
     Public Sub ReflexiveThirdPersonUnidentifiedsingular(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use reflexive pronouns when you want to emphasize that the subject of the sentence does an action to him- or herself. For third person singular use it-itself. The noun and pronoun should be in agreement."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use reflexive pronouns when you want to emphasize that the subject of the sentence does an action to him- or herself. For third person singular use it-itself. The noun and pronoun should be in agreement."
+        comment.Add(range, commentText)
     End Sub
     Public Sub ReflexiveFirstPersonplural(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use reflexive pronouns when you want to emphasize that the subject of the sentence does an action to him- or herself. For first person plural use we-ourselves. The noun and pronoun should be in agreement."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use reflexive pronouns when you want to emphasize that the subject of the sentence does an action to him- or herself. For first person plural use we-ourselves. The noun and pronoun should be in agreement."
+        comment.Add(range, commentText)
     End Sub
     ''' <summary>
     ''' Second person reflexive is the one place where singular and plural texts differ for "you",
@@ -297,14 +296,14 @@ Partial Public Class ConnectCW41
     Public Sub ReflexiveSecondPersonplural(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use reflexive pronouns when you want to emphasize that the subject of the sentence does an action to him- or herself. For second person plural use you-yourselves. The noun and pronoun should be in agreement."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use reflexive pronouns when you want to emphasize that the subject of the sentence does an action to him- or herself. For second person plural use you-yourselves. The noun and pronoun should be in agreement."
+        comment.Add(range, commentText)
     End Sub
     Public Sub ReflexiveThirdPersonplural(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use reflexive pronouns when you want to emphasize that the subject of the sentence does an action to him- or herself. For third person plural use they-themselves. The noun and pronoun should be in agreement."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use reflexive pronouns when you want to emphasize that the subject of the sentence does an action to him- or herself. For third person plural use they-themselves. The noun and pronoun should be in agreement."
+        comment.Add(range, commentText)
     End Sub
 #End Region
 
@@ -318,8 +317,8 @@ Partial Public Class ConnectCW41
         Dim range As Word.Range = applicationObject.Selection.Range
         ' The trailing space inside the literal is part of the stored comment body and will appear
         ' in the document.
-        Dim initials As Object = "The subject and verb of a sentence must agree in number (i.e., singular or plural). "
-        comment.Add(range, initials)
+        Dim commentText As Object = "The subject and verb of a sentence must agree in number (i.e., singular or plural). "
+        comment.Add(range, commentText)
     End Sub
 
 #Region "VerbsandAgreement"
@@ -331,8 +330,8 @@ Partial Public Class ConnectCW41
     Public Sub SubjectVerbAgreementINteruptingPhrase(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "The subject and verb of a sentence must agree in number (i.e., singular or plural). Your verb agrees with the noun in the interrupting phrase rather than the subject of the sentence. Rewrite so that the subject and the verb of the sentence agree."
-        comment.Add(range, initials)
+        Dim commentText As Object = "The subject and verb of a sentence must agree in number (i.e., singular or plural). Your verb agrees with the noun in the interrupting phrase rather than the subject of the sentence. Rewrite so that the subject and the verb of the sentence agree."
+        comment.Add(range, commentText)
     End Sub
 #End Region
 #End Region
@@ -345,33 +344,33 @@ Partial Public Class ConnectCW41
     Public Sub SubjectsSubjects(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "The subject of a sentence must be a noun (e.g., student, I, or a verb with -ing added (e.g., learning), verb phrase (e.g., To err is human.), or clause (e.g., What I like is pizza.)."
-        comment.Add(range, initials)
+        Dim commentText As Object = "The subject of a sentence must be a noun (e.g., student, I, or a verb with -ing added (e.g., learning), verb phrase (e.g., To err is human.), or clause (e.g., What I like is pizza.)."
+        comment.Add(range, commentText)
     End Sub
     Public Sub CompleteSubject(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "The complete subject of a sentence includes the noun or pronoun and all of the descriptors of that noun."
-        comment.Add(range, initials)
+        Dim commentText As Object = "The complete subject of a sentence includes the noun or pronoun and all of the descriptors of that noun."
+        comment.Add(range, commentText)
     End Sub
     Public Sub SubjectsSubjectPosition(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "The subject of a sentence typically appears prior to the main verb or verb phrase."
-        comment.Add(range, initials)
+        Dim commentText As Object = "The subject of a sentence typically appears prior to the main verb or verb phrase."
+        comment.Add(range, commentText)
     End Sub
     Public Sub SubjectsCompoundSubjects(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "More than one noun can be joined by a conjunction (e.g., and) to form a compound subject."
-        comment.Add(range, initials)
+        Dim commentText As Object = "More than one noun can be joined by a conjunction (e.g., and) to form a compound subject."
+        comment.Add(range, commentText)
     End Sub
     Public Sub SubjectsUnstatedSubjects(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
         ' The trailing space inside the literal is kept in the comment text.
-        Dim initials As Object = "Commands sometimes have an implied subject (i.e., the subject is not spelled out within the sentence). "
-        comment.Add(range, initials)
+        Dim commentText As Object = "Commands sometimes have an implied subject (i.e., the subject is not spelled out within the sentence). "
+        comment.Add(range, commentText)
     End Sub
 
 
@@ -385,14 +384,14 @@ Partial Public Class ConnectCW41
     Public Sub PrepPrepositions(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "A preposition is a word that links nouns and pronouns to other phrases in the sentence. These prepositional phrases provide further information (i.e., movement or position) about the subject and verb."
-        comment.Add(range, initials)
+        Dim commentText As Object = "A preposition is a word that links nouns and pronouns to other phrases in the sentence. These prepositional phrases provide further information (i.e., movement or position) about the subject and verb."
+        comment.Add(range, commentText)
     End Sub
     Public Sub PrepNounsinPrepositionalPhrases(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Nouns in prepositional phrases are never the subject of the sentence."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Nouns in prepositional phrases are never the subject of the sentence."
+        comment.Add(range, commentText)
     End Sub
 
 #End Region
@@ -404,48 +403,48 @@ Partial Public Class ConnectCW41
         ' "i.e.", and others give open examples after "e.g.".
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use an action verb (describes the action the subject performs) here."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use an action verb (describes the action the subject performs) here."
+        comment.Add(range, commentText)
     End Sub
     Public Sub verbformsLinkingVerbstateofbeing(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
         ' The forms listed after "i.e." are presented to the student as the complete set, so any
         ' form added here changes the rule the comment states.
-        Dim initials As Object = "Use an linking verb (describes a state of being) here (i.e., am, are, is, was, or were)."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use an linking verb (describes a state of being) here (i.e., am, are, is, was, or were)."
+        comment.Add(range, commentText)
     End Sub
     Public Sub verbformLinkingVerblinksubjectwithdescriptives(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use a linking verb (link the subject to descriptive words) here (e.g., a form of act, appear, become, feel, get, look, remain, seem, smell, sound, or taste)."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use a linking verb (link the subject to descriptive words) here (e.g., a form of act, appear, become, feel, get, look, remain, seem, smell, sound, or taste)."
+        comment.Add(range, commentText)
     End Sub
     Public Sub verbformHelpingVerbtense(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
         ' "etc." marks this list as open, unlike the closed lists introduced with "i.e." elsewhere
         ' in this region.
-        Dim initials As Object = "Use a helping verb that communicates tense here (e.g., have, had, has been, etc.)."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use a helping verb that communicates tense here (e.g., have, had, has been, etc.)."
+        comment.Add(range, commentText)
     End Sub
     Public Sub verbformHelpingVerbnegativestructure(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use a helping verb that communicates negative structure here (e.g., do not, is not, are not, etc.)."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use a helping verb that communicates negative structure here (e.g., do not, is not, are not, etc.)."
+        comment.Add(range, commentText)
     End Sub
     Public Sub verbformHelpingVerbquestionstructure(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use a helping verb that communicates question structure here (e.g., do, does, or did)."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use a helping verb that communicates question structure here (e.g., do, does, or did)."
+        comment.Add(range, commentText)
     End Sub
     Public Sub verbformModalVerbFormsPresent(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Use a modal helping verb (indicates ability (e.g., can), obligation (e.g., must), possibility (e.g., may, might, or could), or advice (e.g., should)) here."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use a modal helping verb (indicates ability (e.g., can), obligation (e.g., must), possibility (e.g., may, might, or could), or advice (e.g., should)) here."
+        comment.Add(range, commentText)
     End Sub
     ''' <summary>
     ''' This Sub name is spelled as it stands. A ribbon entry pointing at it must use the same
@@ -456,21 +455,21 @@ Partial Public Class ConnectCW41
         Dim range As Word.Range = applicationObject.Selection.Range
         ' The single quotes around "to" keep the literal simple. A double quote inside a Visual
         ' Basic string would have to be doubled.
-        Dim initials As Object = "Use an infinitive (i.e., 'to' plus a bare form of the verb) following this verb."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Use an infinitive (i.e., 'to' plus a bare form of the verb) following this verb."
+        comment.Add(range, commentText)
     End Sub
     Public Sub verbformGerunds(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
         ' The trailing space inside the literal is carried into the comment body.
-        Dim initials As Object = "This verb should be followed by a second verb with -ing added. "
-        comment.Add(range, initials)
+        Dim commentText As Object = "This verb should be followed by a second verb with -ing added. "
+        comment.Add(range, commentText)
     End Sub
     Public Sub verbformPrepositions(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "If the object of a preposition is a verb and that preposition immediately follows a verb add -ing to the prepositional verb."
-        comment.Add(range, initials)
+        Dim commentText As Object = "If the object of a preposition is a verb and that preposition immediately follows a verb add -ing to the prepositional verb."
+        comment.Add(range, commentText)
     End Sub
 #End Region
 
@@ -482,30 +481,30 @@ Partial Public Class ConnectCW41
     Public Sub Flow(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "This passage is choppy. Rewrite to improve the flow for clarity."
-        comment.Add(range, initials)
+        Dim commentText As Object = "This passage is choppy. Rewrite to improve the flow for clarity."
+        comment.Add(range, commentText)
     End Sub
     Public Sub SentenceUnclear(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        Dim initials As Object = "Unclear. Rewrite so that your intended meaning is more apparent to the reader."
-        comment.Add(range, initials)
+        Dim commentText As Object = "Unclear. Rewrite so that your intended meaning is more apparent to the reader."
+        comment.Add(range, commentText)
     End Sub
     Public Sub Filler(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
         ' This text tells the student to remove or rewrite the selected text. The handler itself
         ' only adds a comment and never edits the document.
-        Dim initials As Object = "The selected text is filler that adds to the length of your paper without adding sufficient value. Remove it and/or rewrite this portion of your paper."
-        comment.Add(range, initials)
+        Dim commentText As Object = "The selected text is filler that adds to the length of your paper without adding sufficient value. Remove it and/or rewrite this portion of your paper."
+        comment.Add(range, commentText)
     End Sub
     Public Sub Redundant(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
         ' This comment does not point to where the point was made before. The instructor's
         ' selection marks only the repeated passage.
-        Dim initials As Object = "This text is repetitive, as you have previously made this point."
-        comment.Add(range, initials)
+        Dim commentText As Object = "This text is repetitive, as you have previously made this point."
+        comment.Add(range, commentText)
     End Sub
 #End Region
 
