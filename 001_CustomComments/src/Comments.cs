@@ -31,7 +31,6 @@ namespace CustomComments
             _idDictionary.Clear();
             _currentId = 0;
             _currentIdStatic = 0;
-            _root = new CommentItem();
             // A missing or unreadable file yields an empty tree, so the menu starts out blank.
             _root = ConfigHelper.LoadOrNew<CommentItem>(CommentsConfigPath);
             // Top-level items get static ribbon ids and deeper items get dynamic "_item_" ids, all

@@ -23,7 +23,7 @@ namespace CustomComments
             }
             catch
             {
-                return ((TType) null);
+                return null;
             }
         }
 
